@@ -1,0 +1,77 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the wizard as a user does: the form shown, buttons clicked, and every modal window
+''' that opens meanwhile read and closed.
+''' </summary>
+Module Aiuto
+
+    Public Const Porta As String = "/dev/ttyUSB0"
+
+    Function Avvia() As Procedura_guidata
+        Dim f As New Procedura_guidata()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Closes the form as File > Exit does, confirming the question.</summary>
+    Sub Chiudi(ByVal f As Procedura_guidata)
+        ConDialoghi(Sub() f.Close(), Function(w) Premi(w, True))
+        f.Dispose()
+    End Sub
+
+    Function Campo(ByVal f As Object, ByVal nome As String) As Object
+        Return GetType(Procedura_guidata).GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+    End Function
+
+    Sub Chiama(ByVal f As Object, ByVal nome As String, ByVal ParamArray args() As Object)
+        GetType(Procedura_guidata).GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
+    End Sub
+
+    ''' <summary>The page number shown, checked against the page that the tab control holds.</summary>
+    Function Pagina(ByVal f As Procedura_guidata) As Integer
+        Dim stato As Integer = CInt(Campo(f, "stato"))
+        Assert.Same(DirectCast(Campo(f, "tabs"), TabPage())(stato), f.TabControl1.TabPages(0))
+        Return stato
+    End Function
+
+    ''' <summary>Answers a message dialog with OK (True) or Cancel (False).</summary>
+    Function Premi(ByVal w As Form, ByVal ok As Boolean) As Boolean
+        Dim m As frmVisualizzaMessaggio = TryCast(w, frmVisualizzaMessaggio)
+        If m Is Nothing Then Return False
+        If ok Then m.btnOK.PerformClick() Else m.btnCancel.PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Runs azione; each modal window that opens meanwhile goes to risposta, or, when it does not
+    ''' take it, is closed with OK. Returns the texts of the message dialogs, in order.
+    ''' </summary>
+    Function ConDialoghi(ByVal azione As Action, Optional ByVal risposta As Func(Of Form, Boolean) = Nothing) As List(Of String)
+        Dim visti As New List(Of String)
+        Dim gestiti As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If w.Modal AndAlso w.Visible AndAlso Not gestiti.Contains(w) Then
+                                       gestiti.Add(w)
+                                       Dim m As frmVisualizzaMessaggio = TryCast(w, frmVisualizzaMessaggio)
+                                       If m IsNot Nothing Then visti.Add(m.txtMsg.Text)
+                                       If risposta Is Nothing OrElse Not risposta(w) Then Premi(w, True)
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            azione()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return visti
+    End Function
+
+End Module
