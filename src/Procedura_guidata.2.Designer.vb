@@ -14,6 +14,7 @@ Partial Class Procedura_guidata
         Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LinguaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InformazioniToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -714,9 +715,14 @@ Partial Class Procedura_guidata
         Me.FileToolStripMenuItem1.AccessibleName = Nothing
         resources.ApplyResources(Me.FileToolStripMenuItem1, "FileToolStripMenuItem1")
         Me.FileToolStripMenuItem1.BackgroundImage = Nothing
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         Me.FileToolStripMenuItem1.ShortcutKeyDisplayString = Nothing
+        '
+        'ToolStripMenuItem1
+        '
+        resources.ApplyResources(Me.ToolStripMenuItem1, "ToolStripMenuItem1")
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         '
         'ExitToolStripMenuItem
         '

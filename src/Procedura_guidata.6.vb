@@ -106,7 +106,7 @@ Partial Public Class Procedura_guidata
         UpdateStyles()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         ' The last saved folder is the starting point of the dialog; the setting is rewritten only
         ' when the user confirms with OK.
         wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")

@@ -38,6 +38,19 @@ Module Aiuto
         Return stato
     End Function
 
+    ''' <summary>Answers a file dialog: types the file name and presses Open or Save.</summary>
+    Function Scegli(ByVal w As Form, ByVal nome As String) As Boolean
+        If w.ActiveControl Is Nothing OrElse Not TypeOf w.ActiveControl Is ComboBox Then Return False
+        w.ActiveControl.Text = nome
+        w.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>Page 8's Load from file, with the file chosen in its dialog; the messages seen.</summary>
+    Function Carica(ByVal f As Procedura_guidata, ByVal nome As String) As List(Of String)
+        Return ConDialoghi(Sub() f.btnLoadFile.PerformClick(), Function(w) Scegli(w, nome))
+    End Function
+
     ''' <summary>Answers a message dialog with OK (True) or Cancel (False).</summary>
     Function Premi(ByVal w As Form, ByVal ok As Boolean) As Boolean
         Dim m As frmVisualizzaMessaggio = TryCast(w, frmVisualizzaMessaggio)
@@ -48,7 +61,7 @@ Module Aiuto
 
     ''' <summary>
     ''' Runs azione; each modal window that opens meanwhile goes to risposta, or, when it does not
-    ''' take it, is closed with OK. Returns the texts of the message dialogs, in order.
+    ''' take it, is closed with OK (a window that neither takes yet is offered again). Returns the texts of the message dialogs, in order.
     ''' </summary>
     Function ConDialoghi(ByVal azione As Action, Optional ByVal risposta As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim visti As New List(Of String)
@@ -57,10 +70,12 @@ Module Aiuto
         AddHandler t.Tick, Sub()
                                For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                    If w.Modal AndAlso w.Visible AndAlso Not gestiti.Contains(w) Then
-                                       gestiti.Add(w)
                                        Dim m As frmVisualizzaMessaggio = TryCast(w, frmVisualizzaMessaggio)
-                                       If m IsNot Nothing Then visti.Add(m.txtMsg.Text)
-                                       If risposta Is Nothing OrElse Not risposta(w) Then Premi(w, True)
+                                       Dim testo As String = If(m Is Nothing, Nothing, m.txtMsg.Text)
+                                       If (risposta IsNot Nothing AndAlso risposta(w)) OrElse Premi(w, True) Then
+                                           gestiti.Add(w)
+                                           If m IsNot Nothing Then visti.Add(testo)
+                                       End If
                                    End If
                                Next
                            End Sub

@@ -15,7 +15,7 @@ export HOME="$root/tests/bin/home" MONO_IOMAP=all
 rm -rf "$HOME"; mkdir -p "$HOME"
 cd "$out"
 set +e
-LD_PRELOAD="$shim" xvfb-run -a mono xunit.console.exe EasyZ4AI.Tests.dll -noshadow "$@" | tee "$out/result.txt"
+LD_PRELOAD="$shim" timeout 1500 xvfb-run -a mono xunit.console.exe EasyZ4AI.Tests.dll -noshadow "$@" | tee "$out/result.txt"
 rc=${PIPESTATUS[0]}
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$out/result.txt" |
   awk -F'[:,] *' '{print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped"}'

@@ -1,7 +1,8 @@
 ' Stand-in for the four-channel analog input module: a Modbus RTU slave on standard input and
 ' output, put behind a serial port of this machine by socat (stubs/module.sh). It answers one
 ' address, given first on its command line, with functions 03, 06 and 16 on a table of holding
-' registers that start from REGISTER=VALUE arguments. A write to register 64 + n (65 to 96)
+' registers that start from REGISTER=VALUE arguments (register 0 the module type 7 in the high
+' byte, 1 its address with baud index 0, 34 firmware 800, unless given). A write to register 64 + n (65 to 96)
 ' lands in register n; other registers keep what was written. An unknown function gets an
 ' exception answer; a wrong address or a bad CRC gets no answer.
 Imports System.Collections.Concurrent
@@ -16,6 +17,7 @@ Module Program
     Sub Main(ByVal args() As String)
         address = CInt(args(0))
         registers(0) = &H701
+        registers(1) = address
         registers(34) = 800
         For Each a As String In args.Skip(1)
             Dim parts() As String = a.Split("="c)
