@@ -43,7 +43,7 @@ Partial Public Class Procedura_guidata
             wVal(0) = NumericUpDownModbusNewAddr.Value
             ' Register 65 packs both values into one word: the baud index in the high byte and the
             ' new address in the low byte. For example, address 5 with baud index 3 gives 3*256+5
-            ' = 773 (&H0305). receiveModbus splits the word with And &HFF and /&H100.
+            ' = 773 (&H0305). receiveModbus splits the word with And &HFF and \&H100.
             wVal(0) = ComboBoxNewBaud.SelectedIndex * 256 + wVal(0)
             req = mRtu.Write_Single_Register(65, wVal(0))
             If req.Length = 0 Then
@@ -347,7 +347,7 @@ Partial Public Class Procedura_guidata
             NumericUpDownModbusNewAddr.Value = wVun(0) And &HFF
             ' The high byte of register 1 is the baud index and the low byte is the module
             ' address. This mirrors the packing in sendModbus.
-            ComboBoxNewBaud.SelectedIndex = CInt(wVun(0) / &H100)
+            ComboBoxNewBaud.SelectedIndex = wVun(0) \ &H100
 
             pBar2.Value = 20
 

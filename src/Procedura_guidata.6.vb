@@ -311,6 +311,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnSendMultipleStrum_Click(sender As System.Object, e As System.EventArgs) Handles btnSendMultipleStrum.Click
         stato = 17
+        Stato17()
 
         nuovaTab()
 

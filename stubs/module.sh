@@ -6,4 +6,5 @@ set -e
 here=$(cd "$(dirname "$0")" && pwd)
 port=${MODULE_PORT:-/dev/ttyUSB0}
 dotnet build "$here/ModbusSlave/ModbusSlave.vbproj" -nologo -v q -o "$here/bin"
+[ -L "$port" ] && rm -f "$port"
 exec socat pty,raw,echo=0,link="$port" EXEC:"mono $here/bin/ModbusSlave.exe $*"

@@ -38,6 +38,68 @@ Module Aiuto
         Return stato
     End Function
 
+    ''' <summary>Pumps the form's messages until cond holds or the seconds run out.</summary>
+    Sub Attendi(ByVal cond As Func(Of Boolean), Optional ByVal secondi As Integer = 60)
+        Dim orologio As Stopwatch = Stopwatch.StartNew()
+        Do Until cond() OrElse orologio.Elapsed.TotalSeconds > secondi
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Page 1's manual connection to the port of the module stand-in; the messages seen.</summary>
+    Function Collega(ByVal f As Procedura_guidata, ByVal indirizzo As Integer) As List(Of String)
+        f.btnRicercaMan.PerformClick()
+        f.cmbModbusCom.SelectedItem = Porta
+        f.numModbusAddr.Value = indirizzo
+        Return ConDialoghi(Sub() f.btnAvanti.PerformClick())
+    End Function
+
+    ''' <summary>Start, connect at address 3, Modify, Read from module: page 9.</summary>
+    Function AvviaELeggi() As Procedura_guidata
+        Dim f As Procedura_guidata = Avvia()
+        f.btnAvanti.PerformClick()
+        Collega(f, 3)
+        f.btnModCfg.PerformClick()
+        Assert.Equal({"Configuration read from the module."}, ConDialoghi(Sub() f.btnLoadStrum.PerformClick()))
+        Return f
+    End Function
+
+    ''' <summary>The program's own Modbus master on the stand-in's port, for what a test sets or reads there.</summary>
+    Sub SulModulo(ByVal azione As Action(Of clsModbus))
+        Dim ser As New clsSeriale()
+        ser.Serial_Open(Porta, 9600, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 100, IO.Ports.Handshake.None)
+        Dim rtu As New clsModbus() With {.Address = 3, .nRetry = 3, .Timeout = 500}
+        rtu.Modbus_setSerial(ser)
+        Try
+            azione(rtu)
+        Finally
+            ser.Serial_Close()
+        End Try
+    End Sub
+
+    ''' <summary>Every control that a .pdm4ai file holds, as text, in one list.</summary>
+    Function Valori(ByVal f As Procedura_guidata) As String()
+        Dim v As New List(Of String)
+        For Each c As ComboBox In {f.ComboBoxIN1Type, f.ComboBoxIN2Type, f.ComboBoxIN3Type, f.ComboBoxIN4Type, f.cmbMBon, f.ComboBoxNewBaud, f.ComboBoxNewParity, f.ComboBoxDelay, f.ComboBoxSpeed}
+            v.Add(c.Name & "=" & c.SelectedIndex)
+        Next
+        For Each n As NumericUpDown In {f.nudInizioScala1, f.nudInizioScala2, f.nudInizioScala3, f.nudInizioScala4, f.nudFineScala1, f.nudFineScala2, f.nudFineScala3, f.nudFineScala4,
+                                        f.nudInizioScalaIngresso1, f.nudInizioScalaIngresso2, f.nudInizioScalaIngresso3, f.nudInizioScalaIngresso4,
+                                        f.nudFineScalaIngresso1, f.nudFineScalaIngresso2, f.nudFineScalaIngresso3, f.nudFineScalaIngresso4, f.NumericUpDownModbusNewAddr}
+            v.Add(n.Name & "=" & n.Value)
+        Next
+        For Each t As TrackBar In {f.trbarLivelloFiltro1, f.trbarLivelloFiltro2, f.trbarLivelloFiltro3, f.trbarLivelloFiltro4}
+            v.Add(t.Name & "=" & t.Value)
+        Next
+        Return v.ToArray()
+    End Function
+
+    ''' <summary>Whether a light or DIP picture shows the given (on) image.</summary>
+    Function Acceso(ByVal p As PictureBox, ByVal immagine As Bitmap) As Boolean
+        Return DirectCast(p.BackgroundImage, Bitmap).GetPixel(0, 0) = immagine.GetPixel(0, 0)
+    End Function
+
     ''' <summary>Answers a file dialog: types the file name and presses Open or Save.</summary>
     Function Scegli(ByVal w As Form, ByVal nome As String) As Boolean
         If w.ActiveControl Is Nothing OrElse Not TypeOf w.ActiveControl Is ComboBox Then Return False

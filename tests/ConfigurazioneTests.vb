@@ -1,22 +1,5 @@
 Public Class ConfigurazioneTests
 
-    ''' <summary>Every control that a .pdm4ai file holds, as text, in one list.</summary>
-    Private Shared Function Valori(ByVal f As Procedura_guidata) As String()
-        Dim v As New List(Of String)
-        For Each c As ComboBox In {f.ComboBoxIN1Type, f.ComboBoxIN2Type, f.ComboBoxIN3Type, f.ComboBoxIN4Type, f.cmbMBon, f.ComboBoxNewBaud, f.ComboBoxNewParity, f.ComboBoxDelay, f.ComboBoxSpeed}
-            v.Add(c.Name & "=" & c.SelectedIndex)
-        Next
-        For Each n As NumericUpDown In {f.nudInizioScala1, f.nudInizioScala2, f.nudInizioScala3, f.nudInizioScala4, f.nudFineScala1, f.nudFineScala2, f.nudFineScala3, f.nudFineScala4,
-                                        f.nudInizioScalaIngresso1, f.nudInizioScalaIngresso2, f.nudInizioScalaIngresso3, f.nudInizioScalaIngresso4,
-                                        f.nudFineScalaIngresso1, f.nudFineScalaIngresso2, f.nudFineScalaIngresso3, f.nudFineScalaIngresso4, f.NumericUpDownModbusNewAddr}
-            v.Add(n.Name & "=" & n.Value)
-        Next
-        For Each t As TrackBar In {f.trbarLivelloFiltro1, f.trbarLivelloFiltro2, f.trbarLivelloFiltro3, f.trbarLivelloFiltro4}
-            v.Add(t.Name & "=" & t.Value)
-        Next
-        Return v.ToArray()
-    End Function
-
     ''' <summary>Start, Next, Offline, New configuration: page 3 with the default file loaded.</summary>
     Private Shared Function Nuova() As Procedura_guidata
         Dim f As Procedura_guidata = Avvia()
@@ -24,10 +7,6 @@ Public Class ConfigurazioneTests
         f.btnOffline.PerformClick()
         f.btnNuovaCfg.PerformClick()
         Return f
-    End Function
-
-    Private Shared Function Acceso(ByVal p As PictureBox) As Boolean
-        Return DirectCast(p.BackgroundImage, Bitmap).GetPixel(0, 0) = Global.EasyZ4AI.My.Resources.dip_generic_on.GetPixel(0, 0)
     End Function
 
     <Fact>
@@ -101,7 +80,8 @@ Public Class ConfigurazioneTests
             f.btnAvanti.PerformClick()
             Assert.Equal(6, Pagina(f))
             Assert.Equal({False, True}, {f.picSwitchAddr1.Visible, f.LabelBaud.Visible})
-            Assert.Equal({True, False, False, False}, {Acceso(f.picSwitchAnalog1), Acceso(f.picSwitchAnalog2), Acceso(f.picSwitchAnalog3), Acceso(f.picSwitchAnalog4)})
+            Dim luce As Bitmap = Global.EasyZ4AI.My.Resources.dip_generic_on
+            Assert.Equal({True, False, False, False}, {f.picSwitchAnalog1, f.picSwitchAnalog2, f.picSwitchAnalog3, f.picSwitchAnalog4}.Select(Function(p) Acceso(p, luce)))
             f.btnIndietro.PerformClick()
             f.cmbMBon.SelectedIndex = 1
             Assert.True(f.DratefenGroupBoxProtocol.Enabled)
@@ -115,6 +95,7 @@ Public Class ConfigurazioneTests
     <Fact>
     Sub J8_J9_salvare_e_ricaricare_un_file()
         Dim nome As String = Path.Combine(Path.GetTempPath(), "ezsalva.pdm4ai")
+        File.Delete(nome)
         Dim f As Procedura_guidata = Nuova()
         Dim g As Procedura_guidata = Nothing
         Try

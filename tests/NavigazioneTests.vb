@@ -102,7 +102,6 @@ Public Class NavigazioneTests
             Assert.True(File.Exists(Path.Combine(scelta, "nuova.pdm4ai")))
         Finally
             File.Delete(f.inifile)
-            Directory.Delete(cartella, True)
             Chiudi(f)
         End Try
     End Sub

@@ -7,7 +7,8 @@ out="$root/tests/bin/run"
 shim=$(bash "$root/stubs/shim.sh")
 dotnet build "$root/tests/EasyZ4AI.Tests.vbproj" -nologo -v q -o "$out"
 cp -r "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/." "$out/"
-bash "$root/stubs/module.sh" 3 &
+# Address 3; register 1 packs baud index 3 with address 200, 11 and 29 are negative (-500, -200).
+bash "$root/stubs/module.sh" 3 1=968 2=27 3=2 4=6 7=8000 8=20000 11=65036 12=4000 24=2 25=10000 26=20000 29=65336 30=4000 &
 module=$!
 trap 'kill $module 2>/dev/null; pkill -f "ModbusSlave.exe" 2>/dev/null || true' EXIT
 for i in $(seq 100); do [ -e /dev/ttyUSB0 ] && break; sleep 0.2; done
@@ -15,7 +16,7 @@ export HOME="$root/tests/bin/home" MONO_IOMAP=all
 rm -rf "$HOME"; mkdir -p "$HOME"
 cd "$out"
 set +e
-LD_PRELOAD="$shim" timeout 1500 xvfb-run -a mono xunit.console.exe EasyZ4AI.Tests.dll -noshadow "$@" | tee "$out/result.txt"
+LD_PRELOAD="$shim" timeout 900 xvfb-run -a mono xunit.console.exe EasyZ4AI.Tests.dll -noshadow "$@" | tee "$out/result.txt"
 rc=${PIPESTATUS[0]}
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*" "$out/result.txt" |
   awk -F'[:,] *' '{print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped"}'
