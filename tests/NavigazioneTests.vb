@@ -106,4 +106,39 @@ Public Class NavigazioneTests
         End Try
     End Sub
 
+    <Fact>
+    Sub J16_aiuto_dal_pulsante_e_dal_menu()
+        Dim f As Procedura_guidata = Avvia()
+        Try
+            Assert.Empty(ConDialoghi(Sub() f.btnHelp.PerformClick()))
+            Assert.Empty(ConDialoghi(Sub() f.HelpToolStripMenuItem1.PerformClick()))
+        Finally
+            Chiudi(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub J17_controllo_aggiornamenti()
+        Dim f As Procedura_guidata = Avvia()
+        Try
+            Assert.Equal("The update address could not be opened.", ConDialoghi(Sub() f.ControllaAggiornamentoToolStripMenuItem1.PerformClick())(0))
+            INI_SCRIVI(f.inifile, "GENERAL", "UPDATE", "/bin/true")
+            Assert.Empty(ConDialoghi(Sub() f.ControllaAggiornamentoToolStripMenuItem1.PerformClick()))
+        Finally
+            File.Delete(f.inifile)
+            Chiudi(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub J21_menu_ospitato()
+        Dim f As Procedura_guidata = Avvia()
+        Try
+            f.EasySetupInit()
+            Assert.Equal({"File"}, f.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray())
+        Finally
+            Chiudi(f)
+        End Try
+    End Sub
+
 End Class
