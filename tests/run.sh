@@ -6,7 +6,7 @@ root=$(cd "$(dirname "$0")/.." && pwd)
 out="$root/tests/bin/run"
 shim=$(bash "$root/stubs/shim.sh")
 dotnet build "$root/tests/EasyZ4AI.Tests.vbproj" -nologo -v q -o "$out"
-cp -r "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/." "$out/"
+cp -r "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/." "$out/"
 # Address 3; register 1 packs baud index 3 with address 200, 11 and 29 are negative (-500, -200).
 bash "$root/stubs/module.sh" 3 1=968 2=27 3=2 4=6 7=8000 8=20000 11=65036 12=4000 24=2 25=10000 26=20000 29=65336 30=4000 &
 module=$!
