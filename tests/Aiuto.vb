@@ -27,10 +27,6 @@ Module Aiuto
         Return GetType(Procedura_guidata).GetField(nome, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
     End Function
 
-    Sub Chiama(ByVal f As Object, ByVal nome As String, ByVal ParamArray args() As Object)
-        GetType(Procedura_guidata).GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, args)
-    End Sub
-
     ''' <summary>The page number shown, checked against the page that the tab control holds.</summary>
     Function Pagina(ByVal f As Procedura_guidata) As Integer
         Dim stato As Integer = CInt(Campo(f, "stato"))
