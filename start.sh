@@ -10,7 +10,7 @@ dotnet build "$root/src/EasyZ4AI.vbproj" -nologo -v q -o "$root/src/bin/run"
 if [ $# -gt 0 ]; then
   bash "$root/stubs/module.sh" "$@" &
   module=$!
-  trap 'kill $module 2>/dev/null; pkill -f ModbusSlave.exe 2>/dev/null || true' EXIT
+  trap 'kill $module 2>/dev/null; wait $module 2>/dev/null || true' EXIT
   for i in $(seq 100); do [ -e "${MODULE_PORT:-/dev/ttyUSB0}" ] && break; sleep 0.2; done
 fi
 run=(mono "$root/src/bin/run/EasyZ4AI.exe")

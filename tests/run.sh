@@ -10,7 +10,7 @@ cp -r "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools
 # Address 3; register 1 packs baud index 3 with address 200, 11 and 29 are negative (-500, -200).
 bash "$root/stubs/module.sh" 3 1=968 2=27 3=2 4=6 7=8000 8=20000 11=65036 12=4000 24=2 25=10000 26=20000 29=65336 30=4000 &
 module=$!
-trap 'kill $module 2>/dev/null; pkill -f "ModbusSlave.exe" 2>/dev/null || true' EXIT
+trap 'kill $module 2>/dev/null; wait $module 2>/dev/null || true' EXIT
 for i in $(seq 100); do [ -e /dev/ttyUSB0 ] && break; sleep 0.2; done
 export HOME="$root/tests/bin/home" MONO_IOMAP=all
 rm -rf "$HOME"; mkdir -p "$HOME"
