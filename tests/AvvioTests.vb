@@ -57,9 +57,10 @@ Public Class AvvioTests
                               End Function)
             Assert.Equal({"The new language will be used at the next start of the program."}, msg)
             Assert.Equal("it", INI_LEGGI(f.inifile, "GENERAL", "LANGUAGE", ""))
-            Dim g As New Procedura_guidata()
-            Assert.Equal("it-IT", Thread.CurrentThread.CurrentUICulture.Name)
-            g.Dispose()
+            Dim g As Procedura_guidata = Avvia()
+            Assert.Equal("Non connesso", g.txtStato.Text)
+            Assert.Equal("Avanti", g.btnAvanti.Text)
+            Chiudi(g)
             File.Delete(f.inifile)
         Finally
             Thread.CurrentThread.CurrentCulture = CultureInfo.CreateSpecificCulture("en")
