@@ -440,6 +440,7 @@ Partial Class Procedura_guidata
         resources.ApplyResources(Me.tbUnitaMisuraIn1, "tbUnitaMisuraIn1")
         Me.tbUnitaMisuraIn1.BackgroundImage = Nothing
         Me.tbUnitaMisuraIn1.Name = "tbUnitaMisuraIn1"
+        Me.tbUnitaMisuraIn1.ReadOnly = True
         Me.Label12.AccessibleDescription = Nothing
         Me.Label12.AccessibleName = Nothing
         resources.ApplyResources(Me.Label12, "Label12")

@@ -598,6 +598,8 @@ Partial Public Class Procedura_guidata
                 Return True
             End If
 
+            mCom.Serial_Close()
+
         Catch ex As Exception
             If mCom.Serial_isOpen() Then
                 mCom.Serial_Close()

@@ -612,10 +612,6 @@ Partial Public Class Procedura_guidata
             End If
 
 
-            If mCom.Serial_isOpen = True Then
-                mCom.Serial_Close()
-            End If
-
             ReDim wv(-1)
             pBarReading.Value = 0
 

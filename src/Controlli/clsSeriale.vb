@@ -3,8 +3,7 @@ Imports System.IO.Ports
 Namespace Global.Controlli
 
     ''' <summary>
-    ''' One serial port at a time. The last settings are kept after Serial_Close, so a request that
-    ''' clsModbus sends on a closed port reopens it with them.
+    ''' One serial port at a time. A request that clsModbus sends on a closed port fails.
     ''' </summary>
     Public Class clsSeriale
 
@@ -32,10 +31,9 @@ Namespace Global.Controlli
         End Function
 
         ''' <summary>
-        ''' The port for a request, reopened with the last settings when it was closed.
+        ''' The port for a request.
         ''' </summary>
         Friend Function PortaAperta() As SerialPort
-            If Not Serial_isOpen() Then porta.Open()
             Return porta
         End Function
 
