@@ -1,10 +1,7 @@
 Imports Controlli
-Imports EasyZ4AI.utilMODBUS
 
 Partial Public Class Procedura_guidata
     Inherits System.Windows.Forms.Form
-
-    Private Shared __ENCList As New ArrayList
 
 #Region "Variabili"
 

@@ -1,4 +1,3 @@
-Imports EasyZ4AI.Modbus_RTU_Serial
 Imports System.Math
 
 Partial Public Class Procedura_guidata
