@@ -109,19 +109,15 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function Right_Shift(ByVal valore As UInteger, ByVal nr_bit As Integer) As UInteger
-        Dim t_mod As UInteger
         ' 2 ^ nr_bit is a Double, and integer division by it drops the low bits: 40 shifted by 3
         ' gives 5.
-        t_mod = valore \ (2 ^ nr_bit)
-        Return t_mod
+        Return valore \ (2 ^ nr_bit)
     End Function
 
     Private Function Left_Shift(ByVal valore As UInteger, ByVal nr_bit As Integer) As UInteger
-        Dim t_mod As UInteger
         ' The Double product is converted back to UInteger, so a result above UInteger.MaxValue
         ' throws instead of wrapping.
-        t_mod = valore * (2 ^ nr_bit)
-        Return t_mod
+        Return valore * (2 ^ nr_bit)
     End Function
 
 

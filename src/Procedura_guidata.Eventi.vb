@@ -114,9 +114,7 @@ Partial Public Class Procedura_guidata
         Dim cartella As New FolderBrowserDialog
         cartella.Description = My.Resources.WorkDir
         cartella.SelectedPath = wkdir
-        Dim risultato As DialogResult
-        risultato = cartella.ShowDialog
-        If risultato = DialogResult.OK Then
+        If cartella.ShowDialog = DialogResult.OK Then
             wkdir = cartella.SelectedPath
             INI_SCRIVI(inifile, sezGenerale, keyWkDir, wkdir)
         End If
@@ -158,16 +156,12 @@ Partial Public Class Procedura_guidata
 
         ' Reads one digit each at positions 1, 2 and 3 as major, minor and build, e.g. "V123"
         ' gives 1.2.3.0. Shorter strings or non-digit characters throw.
-        Dim v As New System.Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
-        Return v
+        Return New System.Version(CInt(s.Substring(1, 1)), CInt(s.Substring(2, 1)), CInt(s.Substring(3, 1)), 0)
 
     End Function
 
     Private Sub checkVersione()
         'function that checks if a new version is available
-        Dim newVersion As System.Version = Nothing
-        Dim xmlUrl As String = ""
-
         Try
             ' The stored value is passed to the shell as is; if it is empty or cannot be opened,
             ' the exception is reported to the user.

@@ -26,7 +26,7 @@ Partial Public Class Procedura_guidata
         Dim baud As String = strTmp.Substring(0, strTmp.IndexOf(","))
         Dim baudIdx As Integer = Integer.Parse(baud)
         strTmp = strTmp.Substring(strTmp.IndexOf(",") + 1)
-        baud = CStr(cmbModbusBaud.Items(Integer.Parse(baud)))
+        baud = CStr(cmbModbusBaud.Items(baudIdx))
         ' The baud combo text must start with the numeric rate followed by a space. The rate is
         ' the part before that space, and it is what goes to the probes.
         baud = baud.Substring(0, baud.IndexOf(" "))

@@ -223,9 +223,7 @@ Partial Public Class Procedura_guidata
         bval(3) = reply(ind) \ &H100
         bval(2) = reply(ind) Mod &H100
 
-        Dim s As Single = BitConverter.ToSingle(bval, 0)
-
-        Return s
+        Return BitConverter.ToSingle(bval, 0)
 
     End Function
 
@@ -294,11 +292,9 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function getUnsignedLong(ByRef reply As Integer(), ByVal ind As Integer) As ULong
-        Dim s As ULong
         ' The first register is the high word. For example, registers 1 and 2 give 1*65536+2 =
         ' 65538. The L suffix keeps the product in Long, so it does not overflow Integer.
-        s = reply(ind) * &H10000L + reply(ind + 1)
-        Return s
+        Return reply(ind) * &H10000L + reply(ind + 1)
     End Function
 
 
