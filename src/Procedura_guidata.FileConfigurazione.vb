@@ -124,13 +124,13 @@ Partial Public Class Procedura_guidata
 #Region "Automazione save/load file e coding delle combo"
     Private Sub btnSaveCfgFile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
-            Dim ofd As New SaveFileDialog
-            ofd.Title = My.Resources.SelSaveFile
-            ofd.InitialDirectory = wkdir
-            ofd.Filter = ("(*.pdm4ai) | *.pdm4ai")
+            Dim sfd As New SaveFileDialog
+            sfd.Title = My.Resources.SelSaveFile
+            sfd.InitialDirectory = wkdir
+            sfd.Filter = ("(*.pdm4ai) | *.pdm4ai")
 
-            If ofd.ShowDialog() = DialogResult.OK Then
-                Dim nomefile As String = ofd.FileName
+            If sfd.ShowDialog() = DialogResult.OK Then
+                Dim nomefile As String = sfd.FileName
                 ' The file is removed and recreated empty so that no key from an earlier file
                 ' survives next to the new ones.
                 If File.Exists(nomefile) Then File.Delete(nomefile)
