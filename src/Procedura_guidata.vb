@@ -52,35 +52,15 @@ Partial Public Class Procedura_guidata
     Friend WithEvents Label146 As Label
     Friend WithEvents ComboBoxSpeed As ComboBox
     Friend WithEvents Label130 As Label
-    ''' <summary>
-    ''' Value must stay within Minimum to Maximum, as for pBarReading, or the assignment throws.
-    ''' </summary>
     Friend WithEvents pBar1 As ProgressBar
     Friend WithEvents Label131 As Label
     Friend WithEvents Label_versione As Label
 
-    ''' <summary>
-    ''' Starts as Nothing until assigned.
-    ''' </summary>
     Private cult As String
-    ''' <summary>
-    ''' Int32 is the same type as Integer. It starts at 0.
-    ''' </summary>
     Private mode As Int32
-    ''' <summary>
-    ''' Starts False until set.
-    ''' </summary>
     Private flag_test_configurazione As Boolean
-    ''' <summary>
-    ''' Because it is Public, code outside this form can read or replace it. It is Nothing until
-    ''' set.
-    ''' </summary>
     Public inifile As String
 
-    ''' <summary>
-    ''' These fields keep their values between calls and are never reset here. A new run has to set
-    ''' all of them before use. Until then ricautComs is Nothing and the integers are 0.
-    ''' </summary>
     Private ricautComs() As String
     Private ricautIndCom As Integer
     Private ricautBaud As Integer
@@ -88,8 +68,5 @@ Partial Public Class Procedura_guidata
     Private ricautAddr As Integer
 
 
-    ''' <summary>
-    ''' Starts at 0 until assigned.
-    ''' </summary>
     Private fw As Integer
 End Class
